@@ -69,7 +69,8 @@ Public Class ToolTests
         With MyProject.Forms.Website_Blocker
             .TextBox1.Text = "example.com"
             Click(.Button1)
+            Click(.Button1) ' the box is empty now and blocks nothing
         End With
-        Assert.Equal("127.0.0.1 example.com", IO.File.ReadAllLines("drivers/etc/hosts").Last())
+        Assert.Equal({"", "127.0.0.1 example.com"}, IO.File.ReadAllLines("drivers/etc/hosts"))
     End Sub
 End Class
